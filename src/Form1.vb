@@ -6,9 +6,12 @@ Public Class Form1
     ''' <summary>
     ''' Plays the whole animation on the UI thread, so the form stays busy for the full run. It only
     ''' pauses between frames to let queued messages through. A click that arrives during a run
-    ''' starts this handler again inside the current one before the first run resumes.
+    ''' is ignored, so the current toss ends on its own result.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Static tossing As Boolean
+        If tossing Then Exit Sub
+        tossing = True
         Dim rando As Integer
         ' Seeds Rnd from the system timer so each launch gives a different sequence of tosses.
         Randomize()
@@ -97,5 +100,6 @@ Public Class Form1
             ' The result image for this branch stays in the box until the next click.
             PictureBox1.Image = My.Resources._5
         End If
+        tossing = False
     End Sub
 End Class

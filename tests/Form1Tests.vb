@@ -32,4 +32,16 @@ Public Class Form1Tests
             Assert.True(ShowsFace(shown, Pile_ou_Face.My.Resources._1) OrElse ShowsFace(shown, Pile_ou_Face.My.Resources._5))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ClickDuringTossIsIgnored()
+        Using form As New Form1()
+            form.Show()
+            form.BeginInvoke(New Action(AddressOf form.Button1.PerformClick))
+            Dim watch = Diagnostics.Stopwatch.StartNew()
+            form.Button1.PerformClick()
+            ' One toss takes at most 3.6 s; a second one run inside it would take at least 3.2 s more.
+            Assert.InRange(watch.Elapsed.TotalSeconds, 0, 5)
+        End Using
+    End Sub
 End Class
